@@ -1,0 +1,2 @@
+Partial Public Class passwords_shared_default
+End Class

@@ -560,5 +560,558 @@ Namespace ASP
             __ctrl.Add(__gridDateTimeColumn)
         End Sub
 
+        '''<summary>
+        '''__BuildControl__control289 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control289() As Global.System.Web.UI.WebControls.LinkButton
+            Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
+
+            Dim __parser As System.Web.UI.IParserAccessor
+
+            __ctrl = New Global.System.Web.UI.WebControls.LinkButton
+
+            __parser = __ctrl
+
+            __ctrl.TemplateControl = Me
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "TreePathLinkButton1"
+            __ctrl.CssClass = "GridHyperlink"
+            __ctrl.CommandName = "NavViaTreePath"
+            Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control290()
+            __parser.AddParsedSubObject(__ctrl1)
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control289
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 80672, 518, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBinding__control289(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.WebControls.LinkButton
+            target = CType(sender, Global.System.Web.UI.WebControls.LinkButton)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.CommandArgument = Global.System.Convert.ToString(String.Format("{0}¿{1}", Me.Eval("PasswordID"), Me.Eval("PasswordListID")), Global.System.Globalization.CultureInfo.CurrentCulture)
+
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control290() As Global.System.Web.UI.DataBoundLiteralControl
+            Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+            __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(1, 1)
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control290
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 80876, 297, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBind__control290(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.DataBoundLiteralControl
+            target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "TreePath").ToString()) = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(Me.Eval("TreePath"), Me.Eval("PasswordList")))), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control291() As Global.System.Web.UI.LiteralControl
+            Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+            __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                    ")
+
+            __ctrl.TemplateControl = Me
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 81190, 70, True})
+            Return __ctrl
+        End Function
+
+        '''<summary>
+        '''__BuildControl__control287 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control287(ByVal __ctrl As System.Web.UI.Control)
+            Dim __parser As System.Web.UI.IParserAccessor
+
+            __parser = __ctrl
+            Dim __ctrl2 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control288()
+            __parser.AddParsedSubObject(__ctrl2)
+
+            Dim __ctrl3 As Global.System.Web.UI.WebControls.LinkButton = Me.__BuildControl__control289()
+            __parser.AddParsedSubObject(__ctrl3)
+
+            Dim __ctrl4 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control291()
+            __parser.AddParsedSubObject(__ctrl4)
+
+        End Sub
+
+        ''' <summary>
+        '''__BuildControl__control292 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control292(ByVal __ctrl As Global.System.Web.UI.WebControls.TableItemStyle)
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control286 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control286() As Global.Telerik.Web.UI.GridTemplateColumn
+            Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+
+            __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn
+            __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control287), Nothing)
+            __ctrl.DataField = "TreePath"
+            __ctrl.UniqueName = "TreePath"
+            __ctrl.SortExpression = "TreePath"
+            __ctrl.HeaderText = "Tree Path"
+            __ctrl.DataType = GetType(String)
+            __ctrl.AutoPostBackOnFilter = True
+            __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+            Me.__BuildControl__control292(__ctrl.ItemStyle)
+            Return __ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control295() As Global.System.Web.UI.LiteralControl
+            Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+            __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                        ")
+
+            __ctrl.TemplateControl = Me
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 81870, 74, True})
+            Return __ctrl
+        End Function
+
+        '''<summary>
+        '''__BuildControl__control297 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control297() As Global.System.Web.UI.DataBoundLiteralControl
+            Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+            __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
+
+            __ctrl.SetStaticString(0, vbCrLf & "                                                                            <div style=""margin-right: 16px; float: left;"">" & vbCrLf & "                                                                                ")
+            __ctrl.SetStaticString(1, vbCrLf & "                                                                            </div>" & vbCrLf & vbCrLf & "                                                                            ")
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control297
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 82007, 369, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBind__control297(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.DataBoundLiteralControl
+            target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "UserName").ToString()) = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control299() As Global.System.Web.UI.DataBoundLiteralControl
+            Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+            __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(3, 2)
+
+            __ctrl.SetStaticString(0, vbCrLf & "                                                                                <div class=""multiple"" style=""margin-top: 2px;"" id=""")
+            __ctrl.SetStaticString(1, """ clipValue="""" commandargument=""")
+            __ctrl.SetStaticString(2, """ title=""Copy UserName to clipboard"">")
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control299
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 82711, 553, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBind__control299(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.DataBoundLiteralControl
+            target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.SetDataBoundString(0, Global.System.Convert.ToString(Passwordstate.Crypto.XOREncryption("9119", Me.Eval("UserName").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+            target.SetDataBoundString(1, Global.System.Convert.ToString(String.Format("{0}¿{1}¿{2}¿{3}¿{4}¿{5}¿{6}", "UserName", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Title").ToString()), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description").ToString()), Me.Eval("PasswordID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("PasswordList")), Me.Eval("PasswordListID"), Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("UserName").ToString())), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control298 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control298() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+            Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+            __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+
+            __ctrl.ID = "d_clip_container"
+            Dim __ctrl5 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control299()
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+            __parser.AddParsedSubObject(__ctrl5)
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control298
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 82540, 767, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBinding__control298(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+            target = CType(sender, Global.System.Web.UI.HtmlControls.HtmlGenericControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.Visible = CBool(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "UserName").ToString()) = "", "false", "true"))
+
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control300() As Global.System.Web.UI.LiteralControl
+            Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+            __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                            ")
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 83307, 78, True})
+            Return __ctrl
+        End Function
+
+        '''<summary>
+        '''__BuildControl__control296 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control296() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+            Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
+
+            __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
+
+            __ctrl.TemplateControl = Me
+            __ctrl.ID = "UserNameWrapper1"
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
+            Dim __ctrl6 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control297()
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+            __parser.AddParsedSubObject(__ctrl6)
+            Dim __ctrl7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControl__control298()
+            __parser.AddParsedSubObject(__ctrl7)
+            Dim __ctrl8 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control300()
+            __parser.AddParsedSubObject(__ctrl8)
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 81944, 1447, False})
+            Return __ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control301() As Global.System.Web.UI.LiteralControl
+            Dim __ctrl As Global.System.Web.UI.LiteralControl
+
+            __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                                                        </div>" & vbCrLf & "                                                                    ")
+
+            __ctrl.TemplateControl = Me
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 83391, 150, True})
+            Return __ctrl
+        End Function
+
+        '''<summary>
+        '''__BuildControl__control294 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control294(ByVal __ctrl As System.Web.UI.Control)
+            Dim __parser As System.Web.UI.IParserAccessor
+
+            __parser = __ctrl
+            Dim __ctrl9 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control295()
+            __parser.AddParsedSubObject(__ctrl9)
+
+            Dim __ctrl10 As Global.System.Web.UI.HtmlControls.HtmlGenericControl = Me.__BuildControl__control296()
+            __parser.AddParsedSubObject(__ctrl10)
+
+            Dim __ctrl11 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control301()
+            __parser.AddParsedSubObject(__ctrl11)
+
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control293 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control293() As Global.Telerik.Web.UI.GridTemplateColumn
+            Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+
+            __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn
+            __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control294), Nothing)
+            __ctrl.UniqueName = "UserName"
+            __ctrl.DataField = "UserName"
+            __ctrl.SortExpression = "UserName"
+            __ctrl.HeaderText = "User Name"
+            __ctrl.HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
+            __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
+            __ctrl.AutoPostBackOnFilter = True
+            __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+            __ctrl.Visible = False
+            Return __ctrl
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control304() As Global.System.Web.UI.DataBoundLiteralControl
+            Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+            __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
+
+            __ctrl.TemplateControl = Me
+            __ctrl.SetStaticString(0, vbCrLf & "                                                                        ")
+            __ctrl.SetStaticString(1, vbCrLf & "                                                                    ")
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control304
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 84020, 338, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBind__control304(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.DataBoundLiteralControl
+            target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString()) Is System.DBNull.Value Or Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "Description").ToString()) = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Description"))), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control303 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control303(ByVal __ctrl As System.Web.UI.Control)
+            Dim __parser As System.Web.UI.IParserAccessor
+
+            __parser = __ctrl
+            Dim __ctrl12 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control304()
+            __parser.AddParsedSubObject(__ctrl12)
+
+        End Sub
+
+        ''' <summary>
+        '''__BuildControl__control305 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control305(ByVal __ctrl As Global.System.Web.UI.WebControls.TableItemStyle)
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control302 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control302() As Global.Telerik.Web.UI.GridTemplateColumn
+            Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+
+            __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn
+            __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control303), Nothing)
+            __ctrl.DataField = "Description"
+            __ctrl.UniqueName = "Description"
+            __ctrl.SortExpression = "Description"
+            __ctrl.HeaderText = "Description"
+            __ctrl.DataType = GetType(String)
+            __ctrl.AutoPostBackOnFilter = True
+            __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+            Me.__BuildControl__control305(__ctrl.ItemStyle)
+            Return __ctrl
+        End Function
+
+        '''<summary>
+        '''__BuildControl__control308 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control308() As Global.System.Web.UI.WebControls.Image
+            Dim __ctrl As Global.System.Web.UI.WebControls.Image
+
+            __ctrl = New Global.System.Web.UI.WebControls.Image
+
+            __ctrl.TemplateControl = Me
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "AccountTypeImage"
+            __ctrl.BorderWidth = New Global.System.Web.UI.WebControls.Unit(0, Global.System.Web.UI.WebControls.UnitType.Pixel)
+            CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control308
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 85172, 546, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBinding__control308(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.WebControls.Image
+            target = CType(sender, Global.System.Web.UI.WebControls.Image)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.ImageUrl = Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" & Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString())), Global.System.Globalization.CultureInfo.CurrentCulture)
+            CType(target, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control309() As Global.System.Web.UI.DataBoundLiteralControl
+            Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
+
+            __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
+
+            __ctrl.TemplateControl = Me
+            __ctrl.SetStaticString(1, " " & vbCrLf & "                                                                        ")
+
+            AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control309
+
+            Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 85917, 264, False})
+            Return __ctrl
+        End Function
+
+        Public Sub __DataBind__control309(ByVal sender As Object, ByVal e As System.EventArgs)
+
+            Dim target As Global.System.Web.UI.DataBoundLiteralControl
+            target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
+
+            Dim Container As Global.Telerik.Web.UI.GridItem
+            Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
+
+            target.SetDataBoundString(0, Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString()) Is System.DBNull.Value Or Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString()) = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("AccountType"))), Global.System.Globalization.CultureInfo.CurrentCulture))
+
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control307 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Sub __BuildControl__control307(ByVal __ctrl As System.Web.UI.Control)
+            Dim __parser As System.Web.UI.IParserAccessor
+
+            __parser = __ctrl
+            Dim __ctrl13 As Global.System.Web.UI.WebControls.Image = Me.__BuildControl__control308()
+            __parser.AddParsedSubObject(__ctrl13)
+
+            Dim __ctrl14 As Global.System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control309()
+            __parser.AddParsedSubObject(__ctrl14)
+
+            __ctrl.SetRenderMethodDelegate(New System.Web.UI.RenderMethod(AddressOf Me.__Render__control307))
+        End Sub
+
+        Private Sub __Render__control307(ByVal __w As System.Web.UI.HtmlTextWriter, ByVal parameterContainer As System.Web.UI.Control)
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 85098, 74, True})
+
+            __w.Write(vbCrLf & "                                                                        ")
+
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+            parameterContainer.Controls(0).RenderControl(__w)
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 85718, 74, True})
+
+            __w.Write(vbCrLf & "                                                                        ")
+
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+
+            Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 85792, 47, False})
+
+
+            If Session("ShowAccountTypeLabel") = True Then
+
+                Me.__PageInspector_EndRenderTracing(New Object() {__w})
+                parameterContainer.Controls(1).RenderControl(__w)
+                Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 86256, 12, False})
+
+            End If
+
+            Me.__PageInspector_EndRenderTracing(New Object() {__w})
+
+        End Sub
+
+        '''<summary>
+        '''__BuildControl__control306 control.
+        '''</summary>
+        '''<remarks>
+        '''Auto-generated method.
+        '''</remarks>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
+        Private Function __BuildControl__control306() As Global.Telerik.Web.UI.GridTemplateColumn
+            Dim __ctrl As Global.Telerik.Web.UI.GridTemplateColumn
+
+            __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn
+            __ctrl.ItemTemplate = New Global.System.Web.UI.CompiledBindableTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control307), Nothing)
+            __ctrl.DataField = "AccountType"
+            __ctrl.UniqueName = "AccountType"
+            __ctrl.SortExpression = "AccountType"
+            __ctrl.HeaderText = "Account Type"
+            __ctrl.DataType = GetType(String)
+            __ctrl.AutoPostBackOnFilter = True
+            __ctrl.CurrentFilterFunction = Global.Telerik.Web.UI.GridKnownFunction.Contains
+            __ctrl.AllowFiltering = False
+            __ctrl.HeaderStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
+            __ctrl.ItemStyle.HorizontalAlign = Global.System.Web.UI.WebControls.HorizontalAlign.Left
+            __ctrl.Visible = False
+            Return __ctrl
+        End Function
+
     End Class
 End Namespace

@@ -10,6 +10,7 @@ Imports System.Web.UI
 
 Partial Class passwords_shared_default
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
 
 #Region "Page Events"
@@ -19,6 +20,12 @@ Partial Class passwords_shared_default
     ''' "copy_password".
     ''' </summary>
     Private displayConditions As String = "edit_password,delete_password,delete_multiple_passwords,copy_password,move_password,view_password_permissions,explore_password_list"
+
+    ''' <summary>
+    ''' Mono's System.Web has no Control.ValidateRequestMode, which the compiled page sets to
+    ''' Disabled; request validation is turned off in web.config instead.
+    ''' </summary>
+    Public Shadows Property ValidateRequestMode As ValidateRequestMode
 
 #End Region
 

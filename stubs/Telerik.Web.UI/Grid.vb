@@ -60,6 +60,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public MustInherit Class GridColumn
+        Implements IParserAccessor
         Public Property UniqueName As String
         Public Property HeaderText As String
         Public Property DataField As String
@@ -72,6 +73,10 @@ Namespace Telerik.Web.UI
         Public Property Visible As Boolean = True
         Public ReadOnly Property HeaderStyle As New TableItemStyle
         Public ReadOnly Property ItemStyle As New TableItemStyle
+
+        ' Markup inside a column's tag holds nothing that it keeps.
+        Public Sub AddParsedSubObject(ByVal obj As Object) Implements IParserAccessor.AddParsedSubObject
+        End Sub
 
         ' Fills a row's cell for this column before the row is bound.
         Friend MustOverride Sub InitializeCell(ByVal cell As TableCell)

@@ -18,6 +18,11 @@ Namespace Telerik.Web.UI
 
     Public Class RadMenuItemCollection
         Inherits List(Of RadMenuItem)
+        Implements IParserAccessor
+
+        Public Sub AddParsedSubObject(ByVal obj As Object) Implements IParserAccessor.AddParsedSubObject
+            Add(CType(obj, RadMenuItem))
+        End Sub
     End Class
 
     Public Class RadMenuItem

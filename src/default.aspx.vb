@@ -82,6 +82,17 @@ Partial Class passwords_shared_default
         FavoritePasswordListsGrid.Rebind()
     End Sub
 
+    ''' <summary>
+    ''' Each password grid shows a row's user name, account type, URL, password strength and expiry date too.
+    ''' </summary>
+    Protected Sub Page_Init(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Init
+        For Each grid As RadGrid In {SearchPasswordsGrid, RecentPasswordsGrid, FavoritePasswordsGrid}
+            For Each column As GridColumn In grid.MasterTableView.Columns
+                If {"UserName", "AccountType", "URLColumn2", "PasswordStrength", "ExpiryDate"}.Contains(column.UniqueName) Then column.Visible = True
+            Next
+        Next
+    End Sub
+
     Protected Sub FavoritePasswordsGrid_NeedDataSource(ByVal sender As Object, ByVal e As EventArgs) Handles FavoritePasswordsGrid.NeedDataSource
         FavoritePasswordsGrid.DataSource = RunSql(PasswordRows & "WHERE p.PasswordID IN (SELECT PasswordID FROM FavoritePasswords WHERE UserID = @UserID) ORDER BY p.Title", "@UserID", Session("UserID"))
     End Sub
@@ -108,7 +119,8 @@ Partial Class passwords_shared_default
 
     ''' <summary>
     ''' Shows the one state of a password row that applies: hidden from all users, checked out,
-    ''' requires check-out, or viewable; and the row's notes in its notes tool tip.
+    ''' requires check-out, or viewable; the row's notes in its notes tool tip; and the menu items
+    ''' for linked passwords where the password is linked.
     ''' </summary>
     Protected Sub PasswordsGrid_ItemDataBound(ByVal sender As Object, ByVal e As GridItemEventArgs) Handles FavoritePasswordsGrid.ItemDataBound, RecentPasswordsGrid.ItemDataBound, SearchPasswordsGrid.ItemDataBound
         Dim row As DataRowView = CType(e.Item.DataItem, DataRowView)
@@ -118,6 +130,9 @@ Partial Class passwords_shared_default
             e.Item.FindControl(part).Visible = (part = state)
         Next
         CType(e.Item.FindControl("RadToolTip1"), RadToolTip).Text = CStr(row("Notes"))
+        For Each item As RadMenuItem In CType(e.Item.FindControl(CType(sender, Control).ID.Replace("Grid", "RadMenu")), RadMenu).Items(0).Items
+            If {"View Linked Passwords", "Unlink Password", "Unlink & Delete Password"}.Contains(item.Text) Then item.Visible = Not IsDBNull(row("LinkID"))
+        Next
         If checkedOut Then CType(e.Item.FindControl("CheckedOutToolTip"), RadToolTip).Text = String.Format("Checked out by {0} since {1:g}", row("CheckOutUserID"), row("CheckOutTime"))
     End Sub
 

@@ -97,7 +97,7 @@ Namespace Telerik.Web.UI
 
     Public Class GridDateTimeColumn
         Inherits GridColumn
-        Public Property DataFormatString As String = "{0}"
+        Public Property DataFormatString As String = "{0:d}"
 
         Friend Overrides Sub InitializeCell(ByVal cell As TableCell)
         End Sub

@@ -103,6 +103,7 @@ Namespace Telerik.Web.UI
             writer.Write("<ul class=""" & cssClass & """" & style & ">")
             For i As Integer = 0 To items.Count - 1
                 Dim item As RadMenuItem = items(i)
+                If Not item.Visible Then Continue For
                 Dim itemPath As String = path & i
                 Dim click As String = String.Format("return RadMenu_Click(this, '{0}', '{1}', '{2}', {3});", OnClientItemClicking, UniqueID, itemPath, item.PostBack.ToString().ToLowerInvariant())
                 writer.Write("<li class=""rmItem"" style=""" & item.Attributes("Style") & """><a href=""#"" class=""rmLink"" data-value=""")

@@ -54,6 +54,22 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub APasswordsStrengthIsTheShareOfItsListsRulesItMeets()
+        Site.Sql("UPDATE Passwords SET Password = 'abc' WHERE PasswordID = 1; UPDATE Passwords SET Password = 'abcdefghijk1!' WHERE PasswordID = 3; " &
+                 "UPDATE PasswordLists SET RequiresUpperAndLowerCase = 1 WHERE PasswordListID = 2; UPDATE Passwords SET Password = 'abcdefghijk1!' WHERE PasswordID = 5; " &
+                 "UPDATE PasswordLists SET CalculationWeightings = '6;1;1;1;1' WHERE PasswordListID = 4; UPDATE Passwords SET Password = 'abcdefghijk1' WHERE PasswordID = 4")
+        visitor.Open()
+        visitor.PostBack("SearchButton", "", "RadComboBox1", "e")
+        Dim expected As New Dictionary(Of String, String) From {{"Company Web Site", "0"}, {"Payroll System", "3"}, {"Mail Server", "1"}, {"Root Certificate Key", "3"}}
+        For Each password In expected
+            Assert.Contains("images/strength" & password.Value & ".png", visitor.Row("SearchPasswordsGrid", password.Key))
+        Next
+        ' the word measures against twelve characters with one of each kind
+        Assert.Contains("¿Very Weak¿", visitor.Row("SearchPasswordsGrid", "Company Web Site"))
+        Assert.Contains("¿Strong¿", visitor.Row("SearchPasswordsGrid", "Payroll System"))
+    End Sub
+
+    <Fact>
     Public Sub ChangingTheDatabaseChangesThePageOnReload()
         visitor.Open()
         Site.Sql("UPDATE Passwords SET Title = 'Public Web Site' WHERE PasswordID = 1")
@@ -183,11 +199,11 @@ Public Class PageTests
     <Fact>
     Public Sub ACopyRecordsAnAuditRecordAndThePasswordShowsFirstUnderRecent()
         visitor.Open()
-        Dim copy As String = Regex.Match(visitor.Row("FavoritePasswordsGrid", "Company Web Site"), "class=""multiple"" [^>]*commandargument=""([^""]*)""").Groups(1).Value
-        Assert.StartsWith("Password¿Company Web Site¿", copy)
+        Dim copy As String = Regex.Match(visitor.Row("FavoritePasswordsGrid", "Database Server"), "class=""multiple"" [^>]*commandargument=""([^""]*)""").Groups(1).Value
+        Assert.StartsWith("UserName¿Database Server¿", copy)
         visitor.PostBack("AddAuditLink", "", "hiddenPasswordField", copy)
-        Assert.Equal("Company Web Site", visitor.Titles("RecentPasswordsGrid")(0))
-        Assert.Equal("1|1|Password Copied to Clipboard", Site.Sql("SELECT PasswordID, PasswordListID, Activity FROM Auditing WHERE UserID = 'demo\alice' ORDER BY AuditingID DESC LIMIT 1"))
+        Assert.Equal("Database Server", visitor.Titles("RecentPasswordsGrid")(0))
+        Assert.Equal("2|2|UserName Copied to Clipboard", Site.Sql("SELECT PasswordID, PasswordListID, Activity FROM Auditing WHERE UserID = 'demo\alice' ORDER BY AuditingID DESC LIMIT 1"))
     End Sub
 
     <Fact>

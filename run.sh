@@ -23,12 +23,11 @@ start() {
     dotnet build "$root/src/App.vbproj" -nologo -v q
     [ -f "$db" ] || reset
     sqlite3 "$db" < "$root/src/App_Data/schema.sql"
-    sed -e "s|@ROOT@|$root|g" -e "s|@PORT@|$port|g" "$root/nginx.conf" > "$run/nginx.conf"
+    sed -e "s|@ROOT@|$root|g" -e "s|@PORT@|$port|g" -e "s|@USER@|$(id -un)|g" "$root/nginx.conf" > "$run/nginx.conf"
     MONO_IOMAP=all nohup fastcgi-mono-server4 /applications=/:"$root/src" /socket=unix:"$run/mono.sock" \
         /logfile="$run/mono.log" > "$run/mono.out" 2>&1 &
     echo $! > "$run/mono.pid"
     for _ in $(seq 100); do [ -S "$run/mono.sock" ] && break; sleep 0.1; done
-    chmod 666 "$run/mono.sock"  # nginx workers run as another user
     nginx -c "$run/nginx.conf" -p "$run"
     echo "serving http://127.0.0.1:$port/passwords/shared/default.aspx"
 }

@@ -169,7 +169,6 @@ Namespace Telerik.Web.UI
         Inherits RadWebControl
         Implements INamingContainer, IPostBackEventHandler
 
-        Private _rows As New List(Of GridItem)
         Private _rowCount As Integer
 
         Public Property AllowPaging As Boolean
@@ -188,12 +187,6 @@ Namespace Telerik.Web.UI
 
         Public Event NeedDataSource As GridNeedDataSourceEventHandler
         Public Event ItemDataBound As GridItemEventHandler
-
-        Public ReadOnly Property Items As List(Of GridItem)
-            Get
-                Return _rows
-            End Get
-        End Property
 
         Public Property SortExpression As String
             Get
@@ -241,7 +234,6 @@ Namespace Telerik.Web.UI
 
         Public Overrides Sub DataBind()
             Controls.Clear()
-            _rows.Clear()
             Dim data As List(Of Object) = Records()
             If Not String.IsNullOrEmpty(SortExpression) Then
                 Dim key As Func(Of Object, Object) = Function(row) DataBinder.Eval(row, SortExpression)
@@ -267,7 +259,6 @@ Namespace Telerik.Web.UI
                     item.Cells.Add(cell)
                 Next
                 Controls.Add(item)
-                _rows.Add(item)
                 item.DataBind()
                 For i As Integer = 0 To MasterTableView.Columns.Count - 1
                     MasterTableView.Columns(i).BindCell(item.Cells(i), item.DataItem)

@@ -56,8 +56,8 @@ Namespace Telerik.Web.UI
             "function RadMenu_Click(a, handler, target, arg, postBack) {" & vbLf &
             "  var sub = a.parentNode.getElementsByTagName('ul')[0], cancel = false;" & vbLf &
             "  if (sub) { sub.style.display = sub.style.display == 'block' ? 'none' : 'block'; return false; }" & vbLf &
-            "  var item = { get_text: function () { return a.textContent; }, get_value: function () { return a.getAttribute('data-value'); } };" & vbLf &
-            "  var args = { get_item: function () { return item; }, set_cancel: function (c) { cancel = c; }, get_cancel: function () { return cancel; } };" & vbLf &
+            "  var item = { get_text: function () { return a.textContent; } };" & vbLf &
+            "  var args = { get_item: function () { return item; }, set_cancel: function (c) { cancel = c; } };" & vbLf &
             "  if (handler && window[handler]) window[handler](a, args);" & vbLf &
             "  if (!cancel && postBack) __doPostBack(target, arg);" & vbLf &
             "  return false;" & vbLf &

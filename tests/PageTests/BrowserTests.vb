@@ -107,11 +107,13 @@ Public Class BrowserTests
     <Fact>
     Public Sub TheLoadingAnimationShowsWhileTheSearchPostsBack()
         OpenPage()
+        Assert.Equal("RadComboBox1", driver.SwitchTo().ActiveElement().GetAttribute("id"))
         Dim animation As IWebElement = driver.FindElement(By.Id("LoadingAnimation"))
         Assert.False(animation.Displayed)
         CType(driver, IJavaScriptExecutor).ExecuteScript("theForm.submit = function () { };")
         driver.FindElement(By.Id("RadComboBox1")).SendKeys("server" & Keys.Tab)
         Assert.True(animation.Displayed)
+        Assert.Equal("RadAjaxManager1", CType(driver, IJavaScriptExecutor).ExecuteScript("ajaxRequest('x'); return theForm.__EVENTTARGET.value;"))
     End Sub
 
     <Fact>

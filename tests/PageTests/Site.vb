@@ -31,6 +31,7 @@ Public Class Site
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Run("bash", "run.sh stop")
+        Reset()
     End Sub
 
     ''' <summary>Puts the sample data back.</summary>

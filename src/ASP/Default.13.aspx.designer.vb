@@ -232,7 +232,7 @@ Partial Public Class passwords_shared_default_aspx
         image.ApplyStyleSheetSkin(Me)
         image.ID = "LaunchURLImage"
         image.BorderWidth = New Global.System.Web.UI.WebControls.Unit(0, Global.System.Web.UI.WebControls.UnitType.Pixel)
-        image.ImageUrl = "/images/black-internet-16.png"
+        image.ImageUrl = "~/images/black-internet-16.png"
         CType(image, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
         AddHandler image.DataBinding, AddressOf Me.__DataBinding__control451
         Me.__PageInspector_SetTraceData(New Object() {image, Nothing, 120483, 243, False})

@@ -31,7 +31,7 @@ Partial Public Class passwords_shared_default_aspx
     <System.Diagnostics.DebuggerNonUserCode>
     Private Sub __BuildControl__control245(ByVal __ctrl As Global.Telerik.Web.UI.GridTableView)
         __ctrl.NoRecordsTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control246)
-        __ctrl.DataKeyNames = New String() {"PasswordID", "PasswordListID", "PasswordList", "Title", "Description", "LinkID", "PrivatePasswordList", "UserName", "ProvideAccessReason", "PasswordResetEnabled", "ScriptID", "AccountType", "CheckInAt", "RequiresCheckOut", "CheckOutUserID", "CheckOutUserName", "ChangeOnCheckin", "PropagatePermissions", "Notes", "HidePasswords", "HostID", "PasswordListResetEnabled", "Password", "ProvideAccessReason", "SessionRecording"}
+        __ctrl.DataKeyNames = New String() {"PasswordID", "PasswordListID", "PasswordList", "Title", "Description", "LinkID", "PrivatePasswordList", "UserName", "ProvideAccessReason", "PasswordResetEnabled", "ScriptID", "AccountType", "CheckInAt", "RequiresCheckOut", "CheckOutUserID", "CheckOutUserName", "ChangeOnCheckin", "PropagatePermissions", "Notes", "HidePasswords", "HostID", "PasswordListResetEnabled", "ProvideAccessReason", "SessionRecording"}
         Me.__BuildControl__control248(__ctrl.Columns)
     End Sub
 

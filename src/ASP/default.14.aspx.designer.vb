@@ -316,7 +316,7 @@ Namespace ASP
             maskImage.ApplyStyleSheetSkin(Me)
             maskImage.ID = "MaskImage"
             maskImage.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-            maskImage.ImageUrl = "/images/black-mask-16.png"
+            maskImage.ImageUrl = "~/images/black-mask-16.png"
             CType(maskImage, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
             CType(maskImage, IAttributeAccessor).SetAttribute("title", "This password is intentially masked and hidden from all users.")
             Me.__PageInspector_SetTraceData(New Object() {maskImage, Nothing, 127110, 213, False})
@@ -371,7 +371,7 @@ Namespace ASP
             imageButton.ApplyStyleSheetSkin(Me)
             imageButton.ID = "CheckedOutImage"
             imageButton.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-            imageButton.ImageUrl = "/images/white-info-16.png"
+            imageButton.ImageUrl = "~/images/white-info-16.png"
             CType(imageButton, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
             Me.__PageInspector_SetTraceData(New Object() {imageButton, Nothing, 127624, 160, False})
             Return imageButton

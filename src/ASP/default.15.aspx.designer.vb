@@ -159,7 +159,7 @@ Namespace ASP
             Dim container As GridItem
             Dim strengthImage As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
             container = CType(strengthImage.BindingContainer, GridItem)
-            strengthImage.ImageUrl = Convert.ToString(GetPasswordStrengthImage(System.Web.HttpUtility.HtmlEncode(Eval("Password").ToString()), CStr(Eval("MinimumLowerCaseCharacters")), CStr(Eval("MinimumNumericCharacters")), CStr(Eval("MinimumSymbolCharacters")), CStr(Eval("MinimumUpperCaseCharacters")), CStr(Eval("PreferredPasswordLength")), CStr(Eval("RequiresUpperAndLowerCase")), CStr(Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
+            strengthImage.ImageUrl = Convert.ToString(GetPasswordStrengthImage(Eval("Password").ToString(), CStr(Eval("MinimumLowerCaseCharacters")), CStr(Eval("MinimumNumericCharacters")), CStr(Eval("MinimumSymbolCharacters")), CStr(Eval("MinimumUpperCaseCharacters")), CStr(Eval("PreferredPasswordLength")), CStr(Eval("RequiresUpperAndLowerCase")), CStr(Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
         <DebuggerNonUserCode>
@@ -268,7 +268,6 @@ Namespace ASP
                 "HidePasswords",
                 "HostID",
                 "PasswordListResetEnabled",
-                "Password",
                 "ProvideAccessReason",
                 "SessionRecording"}
             __BuildControl__control380(tableView.Columns)

@@ -380,7 +380,7 @@ Partial Public Class passwords_shared_default_aspx
         __w.Write(vbCrLf & "        <script type=""text/javascript"">" & vbCrLf & vbCrLf & "            var UserID = '")
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 141039, 41, False})
-        __w.Write(Session("UserID").Replace("\", "\\"))
+        __w.Write(HttpUtility.JavaScriptStringEncode(Session("UserID")))
         Me.__PageInspector_EndRenderTracing(New Object() {__w})
         Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/passwords/shared/default.aspx", 141080, 38, True})
         __w.Write("';" & vbCrLf & "            var PasswordListID = '")

@@ -19,7 +19,7 @@ Partial Public Class passwords_shared_default_aspx
         __ctrl1.ApplyStyleSheetSkin(Me)
         __ctrl1.ID = "LaunchURLImage"
         __ctrl1.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
-        __ctrl1.ImageUrl = "/images/black-internet-16.png"
+        __ctrl1.ImageUrl = "~/images/black-internet-16.png"
         CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
         AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control183
         Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 56415, 243, False})

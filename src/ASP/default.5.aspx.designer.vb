@@ -125,7 +125,7 @@ Partial Public Class passwords_shared_default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "MaskImage"
         ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        ctrl.ImageUrl = "/images/black-mask-16.png"
+        ctrl.ImageUrl = "~/images/black-mask-16.png"
         ctrl.Attributes("Style") = "vertical-align: text-top;"
         ctrl.Attributes("title") = "This password is intentially masked and hidden from all users."
         Me.__PageInspector_SetTraceData(ctrl,Nothing,63017,213,false)
@@ -216,7 +216,7 @@ Partial Public Class passwords_shared_default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "CheckedOutImage"
         ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        ctrl.ImageUrl = "/images/white-info-16.png"
+        ctrl.ImageUrl = "~/images/white-info-16.png"
         ctrl.Attributes("Style") = "vertical-align: text-top;"
         Me.__PageInspector_SetTraceData(ctrl,Nothing,63532,160,false)
         Return ctrl
@@ -592,7 +592,7 @@ Partial Public Class passwords_shared_default_aspx
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control109(ByVal __ctrl As Telerik.Web.UI.GridTableView)
         __ctrl.NoRecordsTemplate = New System.Web.UI.CompiledTemplateBuilder(AddressOf Me.__BuildControl__control110)
-        Dim dataKeys() As String = New String() {"PasswordID", "PasswordListID", "PasswordList", "Title", "Description", "Permissions", "FavoritePasswordID", "PasswordACLID", "DocumentID", "LinkID", "PrivatePasswordList", "UserName", "ProvideAccessReason", "PasswordResetEnabled", "ScriptID", "AccountType", "CheckInAt", "RequiresCheckOut", "CheckOutUserID", "CheckOutUserName", "ChangeOnCheckin", "PropagatePermissions", "Notes", "HidePasswords", "HostID", "PasswordListResetEnabled", "Password", "ProvideAccessReason", "SessionRecording"}
+        Dim dataKeys() As String = New String() {"PasswordID", "PasswordListID", "PasswordList", "Title", "Description", "Permissions", "FavoritePasswordID", "PasswordACLID", "DocumentID", "LinkID", "PrivatePasswordList", "UserName", "ProvideAccessReason", "PasswordResetEnabled", "ScriptID", "AccountType", "CheckInAt", "RequiresCheckOut", "CheckOutUserID", "CheckOutUserName", "ChangeOnCheckin", "PropagatePermissions", "Notes", "HidePasswords", "HostID", "PasswordListResetEnabled", "ProvideAccessReason", "SessionRecording"}
         __ctrl.DataKeyNames = dataKeys
         Me.__BuildControl__control112(__ctrl.Columns)
     End Sub

@@ -42,7 +42,7 @@ Partial Public Class passwords_shared_default_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "LaunchURLImage"
         ctrl.BorderWidth = New Unit(0.0R, UnitType.Pixel)
-        ctrl.ImageUrl = "/images/black-internet-16.png"
+        ctrl.ImageUrl = "~/images/black-internet-16.png"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control313
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 87238, 243, False})

@@ -138,7 +138,7 @@ Namespace ASP
             __ctrl.ApplyStyleSheetSkin(Me)
             __ctrl.ID = "MaskImage"
             __ctrl.BorderWidth = New Global.System.Web.UI.WebControls.Unit(0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.ImageUrl = "/images/black-mask-16.png"
+            __ctrl.ImageUrl = "~/images/black-mask-16.png"
             CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
             CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "This password is intentially masked and hidden from all users. Admins will need to open the record to view the Password.")
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 93903, 271, False})
@@ -219,7 +219,7 @@ Namespace ASP
             __ctrl.ApplyStyleSheetSkin(Me)
             __ctrl.ID = "CheckedOutImage"
             __ctrl.BorderWidth = New Global.System.Web.UI.WebControls.Unit(0R, Global.System.Web.UI.WebControls.UnitType.Pixel)
-            __ctrl.ImageUrl = "/images/white-info-16.png"
+            __ctrl.ImageUrl = "~/images/white-info-16.png"
             CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 94475, 160, False})
 
@@ -451,7 +451,7 @@ Namespace ASP
             Dim Container As Global.Telerik.Web.UI.GridItem
             Dim target As Global.System.Web.UI.WebControls.Image = CType(sender, Global.System.Web.UI.WebControls.Image)
             Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
-            target.ImageUrl = Global.System.Convert.ToString(GetPasswordStrengthImage(Global.System.Web.HttpUtility.HtmlEncode(Me.Eval("Password").ToString()), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), Global.System.Globalization.CultureInfo.CurrentCulture)
+            target.ImageUrl = Global.System.Convert.ToString(GetPasswordStrengthImage(Me.Eval("Password").ToString(), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), Global.System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

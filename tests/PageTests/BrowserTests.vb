@@ -83,10 +83,17 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub TheUrlOpensInANewWindow()
-        Site.Sql("UPDATE Passwords SET URL = '" & Site.Url.Replace("/passwords/shared/default.aspx", "/images/site.png") & "' WHERE PasswordID = 1")
+        Dim url As String = Site.Url.Replace("/passwords/shared/default.aspx", "/images/site.png")
+        Site.Sql("UPDATE Passwords SET URL = '" & url & "' WHERE PasswordID = 1")
+        Site.Sql("UPDATE Passwords SET URL = 'javascript:void(0)' WHERE PasswordID = 2")
         OpenPage()
-        driver.FindElement(By.XPath("//div[@id='FavoritePasswordsGrid']//tr[.//a[text()='Company Web Site']]//a[contains(@href, 'MM_openBrWindow')]")).Click()
+        ' a URL with a script scheme opens no window; the web URL clicked after it does
+        CType(driver, IJavaScriptExecutor).ExecuteScript("window.opened = []; var open = window.open; window.open = function (url) { window.opened.push(url); return open.apply(window, arguments); };")
+        For Each title As String In {"Database Server", "Company Web Site"}
+            driver.FindElement(By.XPath("//div[@id='FavoritePasswordsGrid']//tr[.//a[text()='" & title & "']]//a[contains(@href, 'MM_openBrWindow')]")).Click()
+        Next
         wait.Until(Function(d) d.WindowHandles.Count = 2)
+        Assert.Equal(url, CType(driver, IJavaScriptExecutor).ExecuteScript("return window.opened.join(' ');"))
         driver.SwitchTo().Window(driver.WindowHandles(1))
         Assert.EndsWith("/images/site.png", driver.Url)
     End Sub
@@ -121,6 +128,16 @@ Public Class BrowserTests
         OpenPage()
         Assert.Equal(30, driver.FindElements(By.CssSelector("#chart rect.k-bar")).Count)
         Assert.False(driver.FindElement(By.Id("myOverlay")).Displayed)
+        ' the same for a user whose account name has an apostrophe: the page's script takes the name whole
+        Site.Sql("INSERT INTO Users (UserID) VALUES ('demo\o''brien'); UPDATE Auditing SET UserID = 'demo\o''brien'")
+        Site.SignInUser("demo\o'brien")
+        Try
+            OpenPage()
+            Assert.Equal("demo\o'brien", CType(driver, IJavaScriptExecutor).ExecuteScript("return window.UserID;"))
+            Assert.Equal(30, driver.FindElements(By.CssSelector("#chart rect.k-bar")).Count)
+        Finally
+            Site.SignInUser("demo\alice")
+        End Try
     End Sub
 
     <Fact>

@@ -39,6 +39,13 @@ Public Class Site
         Run("bash", "run.sh reset")
     End Sub
 
+    ''' <summary>Restarts the site with the sign-in stand-in signing that user in.</summary>
+    Public Shared Sub SignInUser(ByVal userID As String)
+        Dim config As String = Path.Combine(Root, "src/web.config")
+        File.WriteAllText(config, Regex.Replace(File.ReadAllText(config), "(key=""SignInUserID"" value="")[^""]*", "${1}" & userID))
+        Run("bash", "run.sh start")
+    End Sub
+
     ''' <summary>Runs SQL on the site's database and returns what it prints.</summary>
     Public Shared Function Sql(ByVal statement As String) As String
         Return Run("sqlite3", "src/App_Data/PasswordManager.db """ & statement.Replace("""", "\""") & """").Trim()

@@ -71,6 +71,11 @@ Public Class BrowserTests
         copy.Click()
         wait.Until(Function(d) d.FindElements(By.XPath("//div[@id='RecentPasswordsGrid']//tr[1]//a[text()='Database Server']")).Count = 1)
         Assert.Equal("2|UserName Copied to Clipboard", Site.Sql("SELECT PasswordID, Activity FROM Auditing ORDER BY AuditingID DESC LIMIT 1"))
+        ' from Recent Passwords too, a password whose list needs no reason is copied at once
+        CType(driver, IJavaScriptExecutor).ExecuteScript("ClipboardJS.copy = function (text) { sessionStorage.copied = text; };")
+        InRow("RecentPasswordsGrid", "Company Web Site", "ProvideAccessReasonFalseDiv").FindElement(By.CssSelector("div.multiple2")).Click()
+        wait.Until(Function(d) Site.Sql("SELECT PasswordID, Activity FROM Auditing ORDER BY AuditingID DESC LIMIT 1") = "1|Password Copied to Clipboard")
+        Assert.Equal("W3b!Admin2024", CType(driver, IJavaScriptExecutor).ExecuteScript("return sessionStorage.copied;"))
     End Sub
 
     <Fact>

@@ -94,9 +94,9 @@ Namespace ASP
         <DebuggerNonUserCode>
         Private Sub __BuildControl__control459(container As Control)
             Dim literal1 As LiteralControl = __BuildControl__control460()
-            Dim div1 As HtmlGenericControl
+            Dim canBeViewedDiv As HtmlGenericControl
             Dim literal2 As LiteralControl
-            Dim div2 As HtmlGenericControl
+            Dim toBeHiddenDiv As HtmlGenericControl
             Dim literal3 As LiteralControl
             Dim checkedOutDiv As HtmlGenericControl
             Dim literal4 As LiteralControl
@@ -104,12 +104,12 @@ Namespace ASP
             Dim literal5 As LiteralControl
             Dim parser As IParserAccessor = container
             parser.AddParsedSubObject(literal1)
-            div1 = __BuildControl__control461()
-            parser.AddParsedSubObject(div1)
+            canBeViewedDiv = __BuildControl__control461()
+            parser.AddParsedSubObject(canBeViewedDiv)
             literal2 = __BuildControl__control475()
             parser.AddParsedSubObject(literal2)
-            div2 = __BuildControl__control476()
-            parser.AddParsedSubObject(div2)
+            toBeHiddenDiv = __BuildControl__control476()
+            parser.AddParsedSubObject(toBeHiddenDiv)
             literal3 = __BuildControl__control480()
             parser.AddParsedSubObject(literal3)
             checkedOutDiv = __BuildControl__control481()
@@ -212,24 +212,24 @@ Namespace ASP
 
         <DebuggerNonUserCode>
         Private Sub __BuildControl__control380(columns As GridColumnCollection)
-            Dim column1 As GridTemplateColumn = __BuildControl__control381()
-            columns.Add(column1)
+            Dim actionsColumn As GridTemplateColumn = __BuildControl__control381()
+            columns.Add(actionsColumn)
             Dim strengthColumn As GridTemplateColumn
             Dim expiryColumn As GridDateTimeColumn
-            Dim column2 As GridTemplateColumn = __BuildControl__control404()
-            columns.Add(column2)
-            Dim column3 As GridTemplateColumn = __BuildControl__control424()
-            columns.Add(column3)
-            Dim column4 As GridTemplateColumn = __BuildControl__control431()
-            columns.Add(column4)
-            Dim column5 As GridTemplateColumn = __BuildControl__control440()
-            columns.Add(column5)
-            Dim column6 As GridTemplateColumn = __BuildControl__control444()
-            columns.Add(column6)
-            Dim column7 As GridTemplateColumn = __BuildControl__control448()
-            columns.Add(column7)
-            Dim column8 As GridTemplateColumn = __BuildControl__control455()
-            columns.Add(column8)
+            Dim titleColumn As GridTemplateColumn = __BuildControl__control404()
+            columns.Add(titleColumn)
+            Dim treePathColumn As GridTemplateColumn = __BuildControl__control424()
+            columns.Add(treePathColumn)
+            Dim userNameColumn As GridTemplateColumn = __BuildControl__control431()
+            columns.Add(userNameColumn)
+            Dim descriptionColumn As GridTemplateColumn = __BuildControl__control440()
+            columns.Add(descriptionColumn)
+            Dim accountTypeColumn As GridTemplateColumn = __BuildControl__control444()
+            columns.Add(accountTypeColumn)
+            Dim urlColumn As GridTemplateColumn = __BuildControl__control448()
+            columns.Add(urlColumn)
+            Dim url2Column As GridTemplateColumn = __BuildControl__control455()
+            columns.Add(url2Column)
             Dim passwordColumn As GridTemplateColumn = __BuildControl__control458()
             columns.Add(passwordColumn)
             strengthColumn = __BuildControl__control491()

@@ -330,10 +330,8 @@ Partial Public Class passwords_shared_default_aspx
         Dim statisticsDiv As HtmlGenericControl
         Dim closingLiteral As LiteralControl
         Dim parser As IParserAccessor
-        Dim size As WebControls.Unit = New WebControls.Unit(100.0, WebControls.UnitType.Percentage)
-        panel.Width = size
-        size = New WebControls.Unit(100.0, WebControls.UnitType.Percentage)
-        panel.Height = size
+        panel.Width = New WebControls.Unit(100.0, WebControls.UnitType.Percentage)
+        panel.Height = New WebControls.Unit(100.0, WebControls.UnitType.Percentage)
         panel.CssClass = "mainPanel"
         openingLiteral = __BuildControl__control93()
         parser = panel

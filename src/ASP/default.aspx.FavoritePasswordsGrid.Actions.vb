@@ -210,7 +210,7 @@ Partial Public Class passwords_shared_default_aspx
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control382(ByVal __ctrl As Global.System.Web.UI.Control)
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control383
@@ -348,7 +348,7 @@ Partial Public Class passwords_shared_default_aspx
         
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control410
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control409

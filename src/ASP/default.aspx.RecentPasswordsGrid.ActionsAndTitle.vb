@@ -170,7 +170,7 @@ Partial Public Class passwords_shared_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control250(ByVal __ctrl As System.Web.UI.Control)
         
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         
         Dim __ctrl1 As System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control251
@@ -325,7 +325,7 @@ Partial Public Class passwords_shared_default_aspx
         __ctrl.ID = "LinkButton1"
         __ctrl.CssClass = "GridHyperlink"
         __ctrl.CommandName = "EditPassword"
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control278
@@ -538,7 +538,7 @@ Partial Public Class passwords_shared_default_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control273(ByVal __ctrl As System.Web.UI.Control)
         
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         
         Dim __ctrl1 As System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control274

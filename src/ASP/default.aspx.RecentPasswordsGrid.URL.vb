@@ -98,7 +98,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl3 As LiteralControl
         Dim ctrl4 As Image
         Dim ctrl5 As LiteralControl
-        Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(ctrl1)
         ctrl2 = Me.__BuildControl__control313()
         parser.AddParsedSubObject(ctrl2)
@@ -150,7 +150,7 @@ Partial Public Class passwords_shared_default_aspx
     <DebuggerNonUserCode()>
     Private Sub __BuildControl__control318(ByVal __ctrl As Control)
         Dim ctrl1 As DataBoundLiteralControl = Me.__BuildControl__control319()
-        Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(ctrl1)
     End Sub
 
@@ -216,7 +216,7 @@ Partial Public Class passwords_shared_default_aspx
         ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
         Dim ctrl1 As DataBoundLiteralControl = Me.__BuildControl__control328()
-        Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
+        Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(ctrl1)
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control327
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 90045, 777, False})
@@ -255,7 +255,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl1 As LiteralControl = Me.__BuildControl__control326()
         Dim ctrl2 As LinkButton
         Dim ctrl3 As DataBoundLiteralControl
-        Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
+        Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(ctrl1)
         ctrl2 = Me.__BuildControl__control327()
         parser.AddParsedSubObject(ctrl2)
@@ -310,7 +310,7 @@ Partial Public Class passwords_shared_default_aspx
         ctrl.OnClientClick = "ProvideAccessReason(this.id, 'View'); return false;"
         CType(ctrl, IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
         Dim ctrl1 As DataBoundLiteralControl = Me.__BuildControl__control334()
-        Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
+        Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(ctrl1)
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control333
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 91875, 739, False})

@@ -19,7 +19,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -45,7 +45,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -71,7 +71,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -97,7 +97,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -123,7 +123,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -149,7 +149,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -175,7 +175,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -201,7 +201,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -227,7 +227,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -253,7 +253,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -280,7 +280,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -306,7 +306,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -333,7 +333,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.FocusedCssClass = "BaseColor"
@@ -357,7 +357,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         Dim __ctrl1 As Global.Telerik.Web.UI.RadMenuItem
         __ctrl1 = Me.__BuildControl__control120
@@ -450,7 +450,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenuItem
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.GroupSettings.OffsetY = 2
@@ -478,7 +478,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         Dim __ctrl1 As Global.Telerik.Web.UI.RadMenuItem
         __ctrl1 = Me.__BuildControl__control118
@@ -501,7 +501,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.RadMenu
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.TemplateControl = Me
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -552,7 +552,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control115
@@ -585,7 +585,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control114),Nothing)
         __ctrl.UniqueName = "ActionsColumn"
@@ -630,7 +630,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.System.Web.UI.WebControls.Image
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.TemplateControl = Me
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -716,7 +716,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.System.Web.UI.WebControls.LinkButton
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.TemplateControl = Me
         __ctrl.ApplyStyleSheetSkin(Me)
@@ -777,7 +777,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl = New Global.System.Web.UI.WebControls.Image
 
-        __parser = CType(__ctrl,System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __ctrl.TemplateControl = Me
         __ctrl.ApplyStyleSheetSkin(Me)

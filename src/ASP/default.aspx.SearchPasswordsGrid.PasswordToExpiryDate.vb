@@ -44,7 +44,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ctrl.TemplateControl = Me
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         ctrl.ID = "PasswordsCanBeViewed"
         CType(ctrl,System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
         Dim __ctrl As System.Web.UI.LiteralControl
@@ -157,7 +157,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ctrl.TemplateControl = Me
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         ctrl.ID = "PasswordToBeHidden"
         ctrl.Visible = false
         CType(ctrl,System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
@@ -283,7 +283,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ctrl.TemplateControl = Me
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         ctrl.ID = "PasswordCheckedOut"
         Dim __ctrl As System.Web.UI.LiteralControl
         __ctrl = Me.__BuildControl__control214()
@@ -344,7 +344,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         ctrl.TemplateControl = Me
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
         ctrl.ID = "PasswordRequiresCheckOut"
         Dim __ctrl As System.Web.UI.LiteralControl
         __ctrl = Me.__BuildControl__control221()
@@ -376,7 +376,7 @@ Partial Public Class passwords_shared_default_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control191(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         Dim __ctrl1 As System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control192()
         __parser.AddParsedSubObject(__ctrl1)
@@ -497,7 +497,7 @@ Partial Public Class passwords_shared_default_aspx
     '''</remarks>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control224(ByVal __ctrl As System.Web.UI.Control)
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
         Dim __ctrl1 As System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control225()
         __parser.AddParsedSubObject(__ctrl1)

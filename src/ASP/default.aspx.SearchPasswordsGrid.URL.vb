@@ -10,19 +10,15 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control183() As System.Web.UI.WebControls.Image
-        Dim __ctrl As System.Web.UI.WebControls.Image
-
-        Dim __ctrl1 As New System.Web.UI.WebControls.Image()
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "LaunchURLImage"
-        __ctrl1.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
-        __ctrl1.ImageUrl = "~/images/black-internet-16.png"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control183
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 56415, 243, False})
+        Dim __ctrl As New System.Web.UI.WebControls.Image()
+        __ctrl.TemplateControl = Me
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "LaunchURLImage"
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.ImageUrl = "~/images/black-internet-16.png"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "vertical-align: text-top;")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control183
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56415, 243, False})
         Return __ctrl
     End Function
 
@@ -37,31 +33,23 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control184() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(72) & "</a>" & vbCrLf & Space(72))
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 56658, 152, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(72) & "</a>" & vbCrLf & Space(72))
+        __ctrl.TemplateControl = Me
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56658, 152, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control185() As System.Web.UI.WebControls.Image
-        Dim __ctrl As System.Web.UI.WebControls.Image
-
-        Dim __ctrl1 As New System.Web.UI.WebControls.Image()
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "URLFiller"
-        __ctrl1.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
-        __ctrl1.ImageUrl = "~/images/spacer.gif"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("title", "")
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control185
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 56810, 234, False})
+        Dim __ctrl As New System.Web.UI.WebControls.Image()
+        __ctrl.TemplateControl = Me
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "URLFiller"
+        __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(0R, System.Web.UI.WebControls.UnitType.Pixel)
+        __ctrl.ImageUrl = "~/images/spacer.gif"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("title", "")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control185
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56810, 234, False})
         Return __ctrl
     End Function
 
@@ -76,13 +64,9 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control186() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(68))
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 57044, 70, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(68))
+        __ctrl.TemplateControl = Me
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 57044, 70, True})
         Return __ctrl
     End Function
 
@@ -93,7 +77,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim __ctrl3 As System.Web.UI.LiteralControl
         Dim __ctrl4 As System.Web.UI.WebControls.Image
         Dim __ctrl5 As System.Web.UI.LiteralControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
             __parser.AddParsedSubObject(__ctrl1)
         __ctrl2 = Me.__BuildControl__control183()
@@ -108,38 +92,30 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control180() As Telerik.Web.UI.GridTemplateColumn
-        Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
-
-        Dim __ctrl1 As New Telerik.Web.UI.GridTemplateColumn()
-
-            __ctrl = __ctrl1
-        __ctrl1.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control181), Nothing)
-        __ctrl1.UniqueName = "URLColumn"
-        __ctrl1.DataField = "URL"
-        __ctrl1.SortExpression = "URL"
-        __ctrl1.HeaderText = "URL"
-        __ctrl1.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
-        __ctrl1.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
-        __ctrl1.AutoPostBackOnFilter = True
-        __ctrl1.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
-        __ctrl1.Visible = False
+        Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn()
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control181), Nothing)
+        __ctrl.UniqueName = "URLColumn"
+        __ctrl.DataField = "URL"
+        __ctrl.SortExpression = "URL"
+        __ctrl.HeaderText = "URL"
+        __ctrl.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
+        __ctrl.AutoPostBackOnFilter = True
+        __ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
+        __ctrl.Visible = False
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control189() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.DataBoundLiteralControl(4, 3)
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        __ctrl1.SetStaticString(0, vbCrLf & Space(72) & "<a href=""javascript: MM_openBrWindow('")
-        __ctrl1.SetStaticString(1, "', '")
-        __ctrl1.SetStaticString(2, "');"" class=""GridHyperlink"" onmouseover=""status=''; return true;"">" & vbCrLf & Space(76))
-        __ctrl1.SetStaticString(3, "</a>" & vbCrLf & Space(68))
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control189
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 57627, 538, False})
+        Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(4, 3)
+        __ctrl.TemplateControl = Me
+        __ctrl.SetStaticString(0, vbCrLf & Space(72) & "<a href=""javascript: MM_openBrWindow('")
+        __ctrl.SetStaticString(1, "', '")
+        __ctrl.SetStaticString(2, "');"" class=""GridHyperlink"" onmouseover=""status=''; return true;"">" & vbCrLf & Space(76))
+        __ctrl.SetStaticString(3, "</a>" & vbCrLf & Space(68))
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control189
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 57627, 538, False})
         Return __ctrl
     End Function
 
@@ -162,74 +138,54 @@ Partial Public Class passwords_shared_default_aspx
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control188(ByVal __ctrl As System.Web.UI.Control)
         Dim __ctrl1 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control189()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
             __parser.AddParsedSubObject(__ctrl1)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control187() As Telerik.Web.UI.GridTemplateColumn
-        Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
-
-        Dim __ctrl1 As New Telerik.Web.UI.GridTemplateColumn()
-
-            __ctrl = __ctrl1
-        __ctrl1.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control188), Nothing)
-        __ctrl1.UniqueName = "URLColumn2"
-        __ctrl1.DataField = "URL"
-        __ctrl1.SortExpression = "URL"
-        __ctrl1.HeaderText = "URL"
-        __ctrl1.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-        __ctrl1.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-        __ctrl1.AutoPostBackOnFilter = True
-        __ctrl1.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
-        __ctrl1.Visible = False
+        Dim __ctrl As New Telerik.Web.UI.GridTemplateColumn()
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control188), Nothing)
+        __ctrl.UniqueName = "URLColumn2"
+        __ctrl.DataField = "URL"
+        __ctrl.SortExpression = "URL"
+        __ctrl.HeaderText = "URL"
+        __ctrl.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
+        __ctrl.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
+        __ctrl.AutoPostBackOnFilter = True
+        __ctrl.CurrentFilterFunction = Telerik.Web.UI.GridKnownFunction.Contains
+        __ctrl.Visible = False
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control192() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(72))
-
-            __ctrl = __ctrl1
-        __ctrl1.TemplateControl = Me
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 58655, 74, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(72))
+        __ctrl.TemplateControl = Me
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 58655, 74, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control194() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(76) & "<div style=""width: 100%;"">" & vbCrLf & Space(80))
-
-            __ctrl = __ctrl1
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 58796, 186, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(76) & "<div style=""width: 100%;"">" & vbCrLf & Space(80))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 58796, 186, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control196() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(84))
-
-            __ctrl = __ctrl1
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 59134, 86, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(84))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 59134, 86, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control198() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.DataBoundLiteralControl(1, 1)
-
-            __ctrl = __ctrl1
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control198
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 59897, 35, False})
+        Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(1, 1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control198
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 59897, 35, False})
         Return __ctrl
     End Function
 
@@ -244,22 +200,18 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control197() As System.Web.UI.WebControls.LinkButton
-        Dim __ctrl As System.Web.UI.WebControls.LinkButton
-
-        Dim __ctrl1 As New System.Web.UI.WebControls.LinkButton()
-
-            __ctrl = __ctrl1
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "MaskedPasswordButton"
-        __ctrl1.CssClass = "wordwrap"
-        __ctrl1.ToolTip = "Click to Show or Hide Password"
-        __ctrl1.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
-        Dim tmp0 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control198()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl1, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(tmp0)
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control197
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 59220, 729, False})
+        Dim __ctrl As New System.Web.UI.WebControls.LinkButton()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MaskedPasswordButton"
+        __ctrl.CssClass = "wordwrap"
+        __ctrl.ToolTip = "Click to Show or Hide Password"
+        __ctrl.OnClientClick = "initiateShowHidePassword(this.id, this.innerHTML); return false;"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
+        Dim maskedLiteral As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control198()
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(maskedLiteral)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control197
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 59220, 729, False})
         Return __ctrl
     End Function
 
@@ -274,16 +226,12 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control199() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.DataBoundLiteralControl(3, 2)
-
-            __ctrl = __ctrl1
-        __ctrl1.SetStaticString(0, vbCrLf & Space(84) & "<div class=""multiple"" id=""")
-        __ctrl1.SetStaticString(1, """ clipValue="""" commandargument=""")
-        __ctrl1.SetStaticString(2, """ title=""Copy password to clipboard"">")
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control199
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 59949, 591, False})
+        Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(3, 2)
+        __ctrl.SetStaticString(0, vbCrLf & Space(84) & "<div class=""multiple"" id=""")
+        __ctrl.SetStaticString(1, """ clipValue="""" commandargument=""")
+        __ctrl.SetStaticString(2, """ title=""Copy password to clipboard"">")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control199
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 59949, 591, False})
         Return __ctrl
     End Function
 
@@ -299,24 +247,20 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control195() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl
-
-        Dim __ctrl1 As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
-
-            __ctrl = __ctrl1
-        __ctrl1.ID = "ProvideAccessReasonFalseDiv"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
-        Dim tmp0 As System.Web.UI.LiteralControl = Me.__BuildControl__control196()
-        Dim tmp1 As System.Web.UI.WebControls.LinkButton
-        Dim tmp2 As System.Web.UI.DataBoundLiteralControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl1, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(tmp0)
-        tmp1 = Me.__BuildControl__control197()
-        __parser.AddParsedSubObject(tmp1)
-        tmp2 = Me.__BuildControl__control199()
-        __parser.AddParsedSubObject(tmp2)
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control195
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 58982, 1601, False})
+        Dim __ctrl As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.ID = "ProvideAccessReasonFalseDiv"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
+        Dim leadingLiteral As System.Web.UI.LiteralControl = Me.__BuildControl__control196()
+        Dim passwordButton As System.Web.UI.WebControls.LinkButton
+        Dim copyLiteral As System.Web.UI.DataBoundLiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(leadingLiteral)
+        passwordButton = Me.__BuildControl__control197()
+        __parser.AddParsedSubObject(passwordButton)
+        copyLiteral = Me.__BuildControl__control199()
+        __parser.AddParsedSubObject(copyLiteral)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control195
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 58982, 1601, False})
         Return __ctrl
     End Function
 
@@ -331,35 +275,23 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control200() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(80) & "</div>" & vbCrLf & Space(80))
-
-            __ctrl = __ctrl1
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 60583, 170, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(80) & "</div>" & vbCrLf & Space(80))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 60583, 170, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control202() As System.Web.UI.LiteralControl
-        Dim __ctrl As System.Web.UI.LiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.LiteralControl(vbCrLf & Space(84))
-
-            __ctrl = __ctrl1
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 60904, 86, True})
+        Dim __ctrl As New System.Web.UI.LiteralControl(vbCrLf & Space(84))
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 60904, 86, True})
         Return __ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control204() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.DataBoundLiteralControl(1, 1)
-
-            __ctrl = __ctrl1
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control204
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 61677, 35, False})
+        Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(1, 1)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control204
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 61677, 35, False})
         Return __ctrl
     End Function
 
@@ -374,22 +306,18 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control203() As System.Web.UI.WebControls.LinkButton
-        Dim __ctrl As System.Web.UI.WebControls.LinkButton
-
-        Dim __ctrl1 As New System.Web.UI.WebControls.LinkButton()
-
-            __ctrl = __ctrl1
-        __ctrl1.ApplyStyleSheetSkin(Me)
-        __ctrl1.ID = "MaskedPasswordButton2"
-        __ctrl1.CssClass = "wordwrap"
-        __ctrl1.ToolTip = "Click to Show or Hide Password"
-        __ctrl1.OnClientClick = "ProvideAccessReason(this.id, 'View'); return false;"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
-        Dim tmp0 As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control204()
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl1, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(tmp0)
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control203
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 60990, 739, False})
+        Dim __ctrl As New System.Web.UI.WebControls.LinkButton()
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MaskedPasswordButton2"
+        __ctrl.CssClass = "wordwrap"
+        __ctrl.ToolTip = "Click to Show or Hide Password"
+        __ctrl.OnClientClick = "ProvideAccessReason(this.id, 'View'); return false;"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "margin-right: 13px; float: left; text-decoration: none; color: #777777; padding-right: 3px;")
+        Dim maskedLiteral As System.Web.UI.DataBoundLiteralControl = Me.__BuildControl__control204()
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(maskedLiteral)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control203
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 60990, 739, False})
         Return __ctrl
     End Function
 
@@ -404,16 +332,12 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control205() As System.Web.UI.DataBoundLiteralControl
-        Dim __ctrl As System.Web.UI.DataBoundLiteralControl
-
-        Dim __ctrl1 As New System.Web.UI.DataBoundLiteralControl(3, 2)
-
-            __ctrl = __ctrl1
-        __ctrl1.SetStaticString(0, vbCrLf & Space(84) & "<div class=""multiple2"" id=""")
-        __ctrl1.SetStaticString(1, """ hiddenvalues=""")
-        __ctrl1.SetStaticString(2, """ title=""Copy password to clipboard"" onclick=""ProvideAccessReason(this.id, 'Copy'); return false;"">")
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBind__control205
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 61729, 473, False})
+        Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(3, 2)
+        __ctrl.SetStaticString(0, vbCrLf & Space(84) & "<div class=""multiple2"" id=""")
+        __ctrl.SetStaticString(1, """ hiddenvalues=""")
+        __ctrl.SetStaticString(2, """ title=""Copy password to clipboard"" onclick=""ProvideAccessReason(this.id, 'Copy'); return false;"">")
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control205
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 61729, 473, False})
         Return __ctrl
     End Function
 
@@ -429,24 +353,20 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control201() As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim __ctrl As System.Web.UI.HtmlControls.HtmlGenericControl
-
-        Dim __ctrl1 As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
-
-            __ctrl = __ctrl1
-        __ctrl1.ID = "ProvideAccessReasonTrueDiv"
-        CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
-        Dim tmp0 As System.Web.UI.LiteralControl = Me.__BuildControl__control202()
-        Dim tmp1 As System.Web.UI.WebControls.LinkButton
-        Dim tmp2 As System.Web.UI.DataBoundLiteralControl
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl1, System.Web.UI.IParserAccessor)
-        __parser.AddParsedSubObject(tmp0)
-        tmp1 = Me.__BuildControl__control203()
-        __parser.AddParsedSubObject(tmp1)
-        tmp2 = Me.__BuildControl__control205()
-        __parser.AddParsedSubObject(tmp2)
-        AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control201
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl1, Nothing, 60753, 1554, False})
+        Dim __ctrl As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
+        __ctrl.ID = "ProvideAccessReasonTrueDiv"
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
+        Dim leadingLiteral As System.Web.UI.LiteralControl = Me.__BuildControl__control202()
+        Dim passwordButton As System.Web.UI.WebControls.LinkButton
+        Dim copyLiteral As System.Web.UI.DataBoundLiteralControl
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
+        __parser.AddParsedSubObject(leadingLiteral)
+        passwordButton = Me.__BuildControl__control203()
+        __parser.AddParsedSubObject(passwordButton)
+        copyLiteral = Me.__BuildControl__control205()
+        __parser.AddParsedSubObject(copyLiteral)
+        AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control201
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 60753, 1554, False})
         Return __ctrl
     End Function
 

@@ -528,8 +528,8 @@ Partial Class passwords_shared_default_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         ' The icon is added before the text literal, so it renders to the left of "Screen
         ' Options". Swapping the two adds swaps their order on screen.
-        Dim ScreenOptionsIconctrl As Global.System.Web.UI.HtmlControls.HtmlImage = Me.__BuildControlScreenOptionsIcon
-        __parser.AddParsedSubObject(ScreenOptionsIconctrl)
+        Dim screenOptionsIcon As Global.System.Web.UI.HtmlControls.HtmlImage = Me.__BuildControlScreenOptionsIcon
+        __parser.AddParsedSubObject(screenOptionsIcon)
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl = Me.__BuildControl__control95
         __parser.AddParsedSubObject(__ctrl1)
 

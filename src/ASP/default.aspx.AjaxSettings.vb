@@ -54,7 +54,7 @@ Namespace ASP
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "RadFilter1"
             ctrl.FilterContainerID = "SearchPasswordsGrid"
-            CType(ctrl, Telerik.Web.UI.RadWebControl).Visible = False
+            ctrl.Visible = False
 
             Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23982, 108, False})
 

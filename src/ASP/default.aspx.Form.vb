@@ -11,421 +11,213 @@ Partial Public Class passwords_shared_default_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control560() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145103
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145103, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlgraphStacked() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         graphStacked = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "graphStacked"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145113
-        traceData(3) = 83
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145113, 83, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control561() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145196
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145196, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlgraphStyle() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         graphStyle = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "graphStyle"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145206
-        traceData(3) = 81
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145206, 81, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control562() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145287
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145287, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlTheValue() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         TheValue = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "TheValue"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145297
-        traceData(3) = 79
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145297, 79, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control563() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145376
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145376, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlObjectID() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         ObjectID = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "ObjectID"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145386
-        traceData(3) = 79
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145386, 79, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control564() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145465
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145465, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlObjectValue() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         ObjectValue = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "ObjectValue"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145475
-        traceData(3) = 82
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145475, 82, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control565() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145557
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145557, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlPasswordID() As TextBox
-        Dim result As TextBox
         Dim control As TextBox = New TextBox()
         PasswordID = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "PasswordID"
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145567
-        traceData(3) = 81
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145567, 81, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control566() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145648
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145648, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlGetValueButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         GetValueButton = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "GetValueButton"
         control.CausesValidation = False
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145658
-        traceData(3) = 116
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145658, 116, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control567() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(" " & vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145774
-        traceData(3) = 11
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145774, 11, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlOneTimeAccessButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         OneTimeAccessButton = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "OneTimeAccessButton"
         control.CausesValidation = False
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145785
-        traceData(3) = 121
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145785, 121, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control568() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("  " & vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 145906
-        traceData(3) = 12
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 145906, 12, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlRefreshChartButton() As LinkButton
-        Dim result As LinkButton
         Dim control As LinkButton = New LinkButton()
         RefreshChartButton = control
         control.ApplyStyleSheetSkin(Me)
         control.ID = "RefreshChartButton"
         control.CausesValidation = False
         CType(control, IAttributeAccessor).SetAttribute("style", "display: none;")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 145918
-        traceData(3) = 120
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 145918, 120, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control569() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl("       " & vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 146038
-        traceData(3) = 17
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 146038, 17, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlhiddenPasswordField() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim control As HtmlInputHidden = New HtmlInputHidden()
         hiddenPasswordField = control
         control.ID = "hiddenPasswordField"
         CType(control, IAttributeAccessor).SetAttribute("type", "hidden")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 146055
-        traceData(3) = 63
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 146055, 63, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control570() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 146118
-        traceData(3) = 10
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 146118, 10, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlAddAuditLink() As HtmlAnchor
-        Dim result As HtmlAnchor
         Dim control As HtmlAnchor = New HtmlAnchor()
         AddAuditLink = control
         control.ID = "AddAuditLink"
         control.HRef = "#"
         AddHandler control.ServerClick, AddressOf AddAuditEvent
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = control
-        traceData(1) = Nothing
-        traceData(2) = 146128
-        traceData(3) = 79
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = control
-        Return result
+        __PageInspector_SetTraceData(control, Nothing, 146128, 79, False)
+        Return control
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control571() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "        " & vbCrLf & "    ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 146207
-        traceData(3) = 16
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 146207, 16, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlouterPageContainer() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim container As HtmlGenericControl = New HtmlGenericControl("div")
         outerPageContainer = container
         container.ID = "outerPageContainer"
@@ -517,37 +309,19 @@ Partial Public Class passwords_shared_default_aspx
         parser.AddParsedSubObject(addAuditAnchor)
         literal571 = __BuildControl__control571()
         parser.AddParsedSubObject(literal571)
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = container
-        traceData(1) = Nothing
-        traceData(2) = 31110
-        traceData(3) = 115119
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = container
-        Return result
+        __PageInspector_SetTraceData(container, Nothing, 31110, 115119, False)
+        Return container
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control572() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "    ")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 146229
-        traceData(3) = 6
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 146229, 6, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlform1() As HtmlForm
-        Dim result As HtmlForm
         Dim form As HtmlForm = New HtmlForm()
         form1 = form
         form.ID = "form1"
@@ -578,32 +352,15 @@ Partial Public Class passwords_shared_default_aspx
         parser.AddParsedSubObject(outerContainer)
         literal572 = __BuildControl__control572()
         parser.AddParsedSubObject(literal572)
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = form
-        traceData(1) = Nothing
-        traceData(2) = 23815
-        traceData(3) = 122427
-        traceData(4) = False
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = form
-        Return result
+        __PageInspector_SetTraceData(form, Nothing, 23815, 122427, False)
+        Return form
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControl__control573() As LiteralControl
-        Dim result As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>")
-        Dim pageInstance As passwords_shared_default_aspx = Me
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 146242
-        traceData(3) = 18
-        traceData(4) = True
-        pageInstance.__PageInspector_SetTraceData(traceData)
-        result = literal
-        Return result
+        __PageInspector_SetTraceData(literal, Nothing, 146242, 18, True)
+        Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode>
